@@ -1,0 +1,32 @@
+''' <summary>
+''' The jobs of Form1, on a shown form, with the sliders' mouse events raised as the mouse raises them.
+''' </summary>
+Public Class FormTests
+	Implements IDisposable
+
+	Private ReadOnly f As New Form1
+
+	Public Sub New()
+		f.Show()
+		Application.DoEvents()
+	End Sub
+
+	Public Sub Dispose() Implements IDisposable.Dispose
+		f.Dispose()
+	End Sub
+
+	<Fact>
+	Public Sub StartShowsTheTextTheTopTabsAndTheVerticalTexts()
+		Assert.StartsWith("Dieses kleine Projekt soll ein kleines Beispiel" & vbCrLf, f.TextBox1.Text)
+		Assert.EndsWith("nicht gehaftet!!!" & vbCrLf & vbCrLf & New String("*"c, 91), f.TextBox1.Text)
+		Assert.True(f.TabControl3.Visible)
+		Assert.False(f.TabControl1.Visible Or f.ListView1.Visible Or f.TabControl2.Visible Or f.ClsSliderLabel8.Visible)
+		Assert.Equal("PressedFalse".Select(Function(c) CStr(c)), Lines(f.ClsSliderLabel6.Text))
+		Assert.Equal("PressedTrue".Select(Function(c) CStr(c)), Lines(f.ClsSliderLabel8.Text))
+	End Sub
+
+	Private Shared Function Lines(text As String) As IEnumerable(Of String)
+		Return text.Split({vbCrLf}, StringSplitOptions.None).Select(Function(l) l.Trim())
+	End Function
+
+End Class
