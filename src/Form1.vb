@@ -155,13 +155,14 @@ Public Class Form1
 				' den Status setzen
 				.ClsSliderLabel1.ButtonMouseInside = False
 				' This handles both the form and TextBox1, so moving onto either clears the hover
-				' state of sliders 1 to 3. Refresh repaints them at once. ClsSliderLabel4 is not
-				' reset here.
+				' state of sliders 1 to 4. Refresh repaints them at once.
 				.ClsSliderLabel1.Refresh()
 				.ClsSliderLabel2.ButtonMouseInside = False
 				.ClsSliderLabel2.Refresh()
 				.ClsSliderLabel3.ButtonMouseInside = False
 				.ClsSliderLabel3.Refresh()
+				.ClsSliderLabel4.ButtonMouseInside = False
+				.ClsSliderLabel4.Refresh()
 
 			End With
 		Catch ex As Exception

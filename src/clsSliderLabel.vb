@@ -485,7 +485,7 @@ Public Class clsSliderLabel
                     Case DockStyle.Left
                         DrawSliderDockStyleLeft(e, ButtonMouseInside, bMausDown, bPressed, iHalfHeight, iWidth)
                     Case DockStyle.Right
-                        DrawSliderDockStyleRight(e, ButtonMouseInside, bMouseDown, bPressed, iHalfHeight, iWidth)
+                        DrawSliderDockStyleRight(e, ButtonMouseInside, bMausDown, bPressed, iHalfHeight, iWidth)
                     Case DockStyle.Top
                         DrawSliderDockStyleTop(e, ButtonMouseInside, bMausDown, bPressed, iHalfWidth, iHeight)
                 End Select

@@ -29,4 +29,17 @@ Public Class FormTests
 		Return text.Split({vbCrLf}, StringSplitOptions.None).Select(Function(l) l.Trim())
 	End Function
 
+	<Fact>
+	Public Sub MovingOntoTheTextClearsTheHoverOfAllFourEdgeSliders()
+		Dim sliders = {f.ClsSliderLabel1, f.ClsSliderLabel2, f.ClsSliderLabel3, f.ClsSliderLabel4}
+		For Each s In sliders
+			MoveTo(s, s.Width \ 2, s.Height \ 2)
+			Assert.True(s.ButtonMouseInside)
+		Next
+		MoveTo(f.TextBox1, 10, 10)
+		For Each s In sliders
+			Assert.False(s.ButtonMouseInside, s.Name)
+		Next
+	End Sub
+
 End Class
