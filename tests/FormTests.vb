@@ -29,6 +29,44 @@ Public Class FormTests
 		Return text.Split({vbCrLf}, StringSplitOptions.None).Select(Function(l) l.Trim())
 	End Function
 
+	<Theory>
+	<InlineData("ClsSliderLabel1", "TabControl1")>
+	<InlineData("ClsSliderLabel2", "ListView1", "ClsSliderLabel8")>
+	<InlineData("ClsSliderLabel3", "TabControl2")>
+	<InlineData("ClsSliderLabel4", "TabControl3")>
+	Public Sub ClickOnTheButtonTogglesTheSlidersPanels(slider As String, ParamArray panels As String())
+		Dim s = CType(f.Controls(slider), clsSliderLabel)
+		Dim start = s.Pressed
+		For Each shown In {Not start, start}
+			ClickCentre(s)
+			Assert.Equal(shown, s.Pressed)
+			For Each panel In panels
+				Assert.Equal(shown, f.Controls(panel).Visible)
+			Next
+		Next
+	End Sub
+
+	<Fact>
+	Public Sub ClickBesideTheButtonOrASecondClickWithoutAMoveChangesNothing()
+		Dim s = f.ClsSliderLabel1
+		ClickAt(s, s.Width \ 2, 5)
+		Assert.False(s.Pressed Or f.TabControl1.Visible)
+		ClickCentre(s)
+		Raise(s, "OnClick", EventArgs.Empty)
+		Assert.True(s.Pressed And f.TabControl1.Visible)
+	End Sub
+
+	<Fact>
+	Public Sub PointerOnTheButtonSetsHoverAndTheHandCursorAndAMoveOffClearsThem()
+		Dim s = f.ClsSliderLabel3
+		MoveTo(s, s.Width \ 2, s.Height \ 2)
+		Assert.True(s.ButtonMouseInside)
+		Assert.Equal(Cursors.Hand, s.Cursor)
+		MoveTo(s, 5, s.Height \ 2)
+		Assert.False(s.ButtonMouseInside)
+		Assert.Equal(Cursors.Default, s.Cursor)
+	End Sub
+
 	<Fact>
 	Public Sub MovingOntoTheTextClearsTheHoverOfAllFourEdgeSliders()
 		Dim sliders = {f.ClsSliderLabel1, f.ClsSliderLabel2, f.ClsSliderLabel3, f.ClsSliderLabel4}
