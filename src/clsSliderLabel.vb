@@ -74,10 +74,10 @@ Public Class clsSliderLabel
     Dim mSolidBrushTriangleMouseDownColor As New SolidBrush(mButtonTriangleMouseDownColor)
 
     ''' <summary>
-    ''' Leave is a focus event, not the pointer leaving the bounds. Apart from here, hover clears
-    ''' only when MouseMove finds the pointer outside MouseRectangle.
+    ''' Leave is a focus event and MouseLeave the pointer leaving the bounds. Apart from here, hover
+    ''' clears only when MouseMove finds the pointer outside MouseRectangle.
     ''' </summary>
-    Private Sub clsSliderLabel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
+    Private Sub clsSliderLabel_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave, Me.MouseLeave
         ButtonMouseInside = False
         Refresh()
     End Sub
@@ -373,6 +373,7 @@ Public Class clsSliderLabel
             ' Triangles are filled only from the cached brush, so the brush has to be rebuilt
             ' here. Assigning only mButtonTriangleDefaultColor would leave the painted color
             ' unchanged.
+            mSolidBrushTriangleDefaultColor.Dispose()
             mSolidBrushTriangleDefaultColor = New SolidBrush(ButtonTriangleDefaultColor)
             Refresh()
         End Set
@@ -387,6 +388,7 @@ Public Class clsSliderLabel
             mButtonTriangleDisabledColor = value
             ' Rebuilt for the same reason as the default-color brush: the disabled triangle is
             ' filled only from this brush.
+            mSolidBrushButtonTriangleDisEnabledColor.Dispose()
             mSolidBrushButtonTriangleDisEnabledColor = New SolidBrush(mButtonTriangleDisabledColor)
             Refresh()
         End Set
@@ -400,6 +402,7 @@ Public Class clsSliderLabel
         Set(ByVal value As System.Drawing.Color)
             mButtonTriangleMouseMoveColor = value
             ' The hover triangle is filled only from this brush, so it is rebuilt with the color.
+            mSolidBrushButtonTriangleMouseMoveColor.Dispose()
             mSolidBrushButtonTriangleMouseMoveColor = New SolidBrush(mButtonTriangleMouseMoveColor)
             Refresh()
         End Set
@@ -413,6 +416,7 @@ Public Class clsSliderLabel
         Set(ByVal value As System.Drawing.Color)
             mButtonTriangleMouseDownColor = value
             ' The held triangle is filled only from this brush, so it is rebuilt with the color.
+            mSolidBrushTriangleMouseDownColor.Dispose()
             mSolidBrushTriangleMouseDownColor = New SolidBrush(mButtonTriangleMouseDownColor)
             Refresh()
         End Set
@@ -453,11 +457,11 @@ Public Class clsSliderLabel
                 Dim rectDraw As Rectangle = New Rectangle(1, 1, iWidth, iHeight)
 
                 'Farbverlauf ausfüllen
-                If DrawGradient Then
+                If DrawGradient And iWidth > 0 And iHeight > 0 Then
                     ' Vertical puts GradientColor1 at the top and GradientColor2 at the bottom;
                     ' Horizontal runs left to right. The brush uses rectDraw as its bounds, so the
-                    ' ramp spans the whole bar. A control 1 px wide or high gives a zero-size
-                    ' rectangle, which the brush constructor rejects with an exception.
+                    ' ramp spans the whole bar. A control 1 px wide or high is left out: its
+                    ' zero-size rectangle would make the brush constructor throw.
                     If VertikalOrientation Then
                         Dim lbr As New Drawing2D.LinearGradientBrush(rectDraw, .GradientColor1, .GradientColor2, Drawing2D.LinearGradientMode.Vertical)
                         e.Graphics.FillRectangle(lbr, rectDraw)
@@ -733,6 +737,8 @@ Public Class clsSliderLabel
                 Dim iUO As Integer = iHeight - 2 - ButtonMargin
                 Dim rectUnter As Rectangle = New Rectangle(iLR, yPosition, iBO, iUO - ButtonMargin)
                 MouseRectangle = rectUnter 'Spendet den Bereich des Piktogramms an den Mauszeiger weiter
+                ' The gradient brush throws on a zero width or height, so such a button is not drawn.
+                If rectUnter.Width = 0 Or rectUnter.Height = 0 Then Exit Sub
 
                 'Dreieck nach unten
                 If Not bPressed Then
@@ -900,6 +906,8 @@ Public Class clsSliderLabel
                 End If
                 Dim rectLinks As Rectangle = New Rectangle(xPosition, iHO, iLE, iHU)
                 MouseRectangle = rectLinks 'Spendet den Bereich des Piktogramms an den Mauszeiger weiter
+                ' The gradient brush throws on a zero width or height, so such a button is not drawn.
+                If rectLinks.Width = 0 Or rectLinks.Height = 0 Then Exit Sub
 
 
                 'Dreieck nach rechts
