@@ -1095,13 +1095,9 @@ Public Class clsSliderLabel
                         e.Graphics.DrawRectangle(pnSchatten, rectRechts)
                     Else 'bMausdown = True
                         'Maus ist gedrückt ausblenden
-                        Dim rectHGmDown As New Rectangle(xPosition, iHO, iLE, iHU) 'ausgeblendet und gedrückt
-                        ' rectHGmDown has the same bounds as rectRechts, and the brush is built on
-                        ' rectRechts, so the fill matches the other states. The outline below
-                        ' still uses rectRechts.
                         If Not ButtonMouseInside Then 'Maus ist gedrückt und kommt auf Button
                             Dim lbrHG As New Drawing2D.LinearGradientBrush(rectRechts, .ButtonMouseInsideGradientColor1, .ButtonMouseInsideGradientColor2, Drawing2D.LinearGradientMode.Horizontal)
-                            e.Graphics.FillRectangle(lbrHG, rectHGmDown)
+                            e.Graphics.FillRectangle(lbrHG, rectRechts)
                             If DrawButtonTriangle Then 'prüft ob ein Dreieck angezeigt werden soll
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
@@ -1112,10 +1108,10 @@ Public Class clsSliderLabel
                         Else 'Maus ist gedrückt, Maus bleibt auf Button
                             If Not HighlightButton Then
                                 Dim lbrHG As New Drawing2D.LinearGradientBrush(rectRechts, .ButtonMouseInsideGradientColor2, .ButtonMouseInsideGradientColor1, Drawing2D.LinearGradientMode.Horizontal)
-                                e.Graphics.FillRectangle(lbrHG, rectHGmDown)
+                                e.Graphics.FillRectangle(lbrHG, rectRechts)
                             Else
                                 Dim lbrHG As New Drawing2D.LinearGradientBrush(rectRechts, .ButtonMouseInsideGradientColor1, .ButtonMouseInsideGradientColor2, Drawing2D.LinearGradientMode.Horizontal)
-                                e.Graphics.FillRectangle(lbrHG, rectHGmDown)
+                                e.Graphics.FillRectangle(lbrHG, rectRechts)
                             End If
                             If DrawButtonTriangle Then 'Dreieck ausfüllen, Button wurde gedrückt
                                 e.Graphics.FillPolygon(mSolidBrushTriangleMouseDownColor, ptPoints)  'Button gedrückt, Dreieck  einfärben
@@ -1126,11 +1122,9 @@ Public Class clsSliderLabel
                     End If
                 Else 'bPressed = True, Button ist gedrückt Buttonhintergrund seitlich ausblenden
                     If Not bMausDown Then 'Zurückspringen
-                        ' Same bounds as rectRechts, so this fill covers exactly the button.
-                        Dim rectHGPressedSeitlichAus As New Rectangle(xPosition, iHO, iLE, iHU) 'ausgeblendet und gedrückt
                         If Not ButtonMouseInside Then 'Zurückspringen Maus kommt
                             Dim lbrHG3 As New Drawing2D.LinearGradientBrush(rectRechts, .ButtonMouseInsideGradientColor1, .ButtonMouseInsideGradientColor2, Drawing2D.LinearGradientMode.Horizontal)
-                            e.Graphics.FillRectangle(lbrHG3, rectHGPressedSeitlichAus)
+                            e.Graphics.FillRectangle(lbrHG3, rectRechts)
                             If DrawButtonTriangle Then
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
@@ -1141,10 +1135,10 @@ Public Class clsSliderLabel
                         Else
                             If Not HighlightButton Then
                                 Dim lbrHG3 As New Drawing2D.LinearGradientBrush(rectRechts, .ButtonMouseInsideGradientColor1, .ButtonMouseInsideGradientColor2, Drawing2D.LinearGradientMode.Horizontal)
-                                e.Graphics.FillRectangle(lbrHG3, rectHGPressedSeitlichAus)
+                                e.Graphics.FillRectangle(lbrHG3, rectRechts)
                             Else
                                 Dim lbrHG3 As New Drawing2D.LinearGradientBrush(rectRechts, .ButtonMouseInsideGradientColor2, .ButtonMouseInsideGradientColor1, Drawing2D.LinearGradientMode.Horizontal)
-                                e.Graphics.FillRectangle(lbrHG3, rectHGPressedSeitlichAus)
+                                e.Graphics.FillRectangle(lbrHG3, rectRechts)
                             End If
                             If DrawButtonTriangle Then
                                 e.Graphics.FillPolygon(mSolidBrushButtonTriangleMouseMoveColor, ptPoints) 'Dreieck beim überfahren mit Maus einfärben
