@@ -67,7 +67,7 @@ Public Class clsSliderLabel
     ''' <summary>
     ''' Each brush caches its color at construction. Only the matching property setter replaces it.
     ''' </summary>
-    Dim mSolidBrushButtonTriangleDisEnabledColor As New SolidBrush(mButtonTriangleDisabledColor)
+    Dim mSolidBrushButtonTriangleDisabledColor As New SolidBrush(mButtonTriangleDisabledColor)
     Private mButtonTriangleMouseMoveColor As Color = Color.Green
     Dim mSolidBrushButtonTriangleMouseMoveColor As New SolidBrush(mButtonTriangleMouseMoveColor)
     Private mButtonTriangleMouseDownColor As Color = Color.Red
@@ -388,8 +388,8 @@ Public Class clsSliderLabel
             mButtonTriangleDisabledColor = value
             ' Rebuilt for the same reason as the default-color brush: the disabled triangle is
             ' filled only from this brush.
-            mSolidBrushButtonTriangleDisEnabledColor.Dispose()
-            mSolidBrushButtonTriangleDisEnabledColor = New SolidBrush(mButtonTriangleDisabledColor)
+            mSolidBrushButtonTriangleDisabledColor.Dispose()
+            mSolidBrushButtonTriangleDisabledColor = New SolidBrush(mButtonTriangleDisabledColor)
             Refresh()
         End Set
     End Property
@@ -578,7 +578,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Schriftzug "nach oben" schatten anzeigen Maus kommt
@@ -611,7 +611,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Maus ist gedrückt, Maus bleibt auf Button
@@ -643,7 +643,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -668,7 +668,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -751,7 +751,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Schriftzug "nach oben" schatten anzeigen Maus kommt
@@ -777,7 +777,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Maus ist gedrückt, Maus bleibt auf Button
@@ -804,7 +804,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -829,7 +829,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -921,7 +921,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Schriftzug "nach links" schatten anzeigen Maus kommt
@@ -947,7 +947,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Maus ist gedrückt, Maus bleibt auf Button
@@ -974,7 +974,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -999,7 +999,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -1075,7 +1075,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Schriftzug "nach rechts schatten anzeigen mit Maus
@@ -1102,7 +1102,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else 'Maus ist gedrückt, Maus bleibt auf Button
@@ -1129,7 +1129,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -1154,7 +1154,7 @@ Public Class clsSliderLabel
                                 If Enabled Then
                                     e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                 Else 'deaktiviert
-                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                    e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                 End If
                             End If
                         Else
@@ -1239,7 +1239,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else 'Schriftzug "nach oben" schatten anzeigen Maus kommt
@@ -1265,7 +1265,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else 'Maus ist gedrückt, Maus bleibt auf Button
@@ -1292,7 +1292,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else
@@ -1317,7 +1317,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else
@@ -1385,7 +1385,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else 'Schriftzug "nach links" schatten anzeigen Maus kommt
@@ -1411,7 +1411,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else 'Maus ist gedrückt, Maus bleibt auf Button
@@ -1438,7 +1438,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else
@@ -1463,7 +1463,7 @@ Public Class clsSliderLabel
                                         If Enabled Then
                                             e.Graphics.FillPolygon(mSolidBrushTriangleDefaultColor, ptPoints) 'Dreieck ausfllen
                                         Else 'deaktiviert
-                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisEnabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
+                                            e.Graphics.FillPolygon(mSolidBrushButtonTriangleDisabledColor, ptPoints) 'deaktivierter Button, stan dardmäßig grau
                                         End If
                                     End If
                                 Else
