@@ -171,8 +171,4 @@ Public Class Form1
 
 	End Sub
 
-	Private Sub TextBox1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, TextBox1.MouseMove
-
-	End Sub
-
 End Class
